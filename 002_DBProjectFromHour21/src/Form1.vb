@@ -120,7 +120,7 @@ Public Class Form1
         showRecords()
     End Sub
 
-    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click, DeleteRecordToolStripMenuItem.Click
         'delete record
         DT.Rows(position).Delete()
         'updating database with changes
