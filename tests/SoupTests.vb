@@ -146,6 +146,16 @@ Public Class SoupTests
         main.btnDelete.PerformClick()
         Assert.Equal({"Tomato", "Minestrone", "Cream of Mushroom"}, Soups().AsEnumerable().Select(Function(r) r("SoupName")))
         Assert.Equal("Tomato", main.txtSoupName.Text)
+        For i = 1 To 3
+            main.btnDelete.PerformClick()
+        Next
+        Assert.Empty(Soups().Rows)
+        ' With every soup gone, Delete and Update have nothing to act on and leave the form as it is.
+        main.btnDelete.PerformClick()
+        main.btnUpdate.PerformClick()
+        main.UpdateRecordToolStripMenuItem.PerformClick()
+        Assert.Empty(Application.OpenForms.OfType(Of updateForm)())
+        Assert.True(main.Visible)
     End Sub
 
     <Fact>

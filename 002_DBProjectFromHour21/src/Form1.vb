@@ -121,6 +121,8 @@ Public Class Form1
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click, DeleteRecordToolStripMenuItem.Click
+        'nothing to delete when the table is empty
+        If DT.Rows.Count = 0 Then Exit Sub
         'delete record
         DT.Rows(position).Delete()
         'updating database with changes
@@ -129,11 +131,15 @@ Public Class Form1
         loadrecords()
     End Sub
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
+        'nothing to update when the table is empty
+        If DT.Rows.Count = 0 Then Exit Sub
         'creating an instance of the update form
         Dim update As New updateForm
         updateForm.ShowDialog()
     End Sub
     Private Sub UpdateRecordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateRecordToolStripMenuItem.Click
+        'nothing to update when the table is empty
+        If DT.Rows.Count = 0 Then Exit Sub
         'creating an instance of the update recorf form
         Dim update As New updateForm
         updateForm.ShowDialog()
