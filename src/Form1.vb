@@ -8,8 +8,8 @@ Public Class Form1
     Public connString As String
     Public DA As OleDbDataAdapter
     ''' <summary>
-    ''' The command builder derives the DELETE command that DA.Update uses in btnDelete_Click from
-    ''' the soups select.
+    ''' The command builder derives the INSERT, UPDATE and DELETE commands that DA.Update uses
+    ''' from the soups select.
     ''' </summary>
     Public CB As OleDbCommandBuilder
     Public DT As New DataTable
@@ -63,7 +63,7 @@ Public Class Form1
     ''' </summary>
     Public Sub loadrecords()
         'set start position
-        Position = 0
+        position = 0
         'clear dt
         DT.Clear()
         'fill dt
@@ -133,15 +133,13 @@ Public Class Form1
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         'nothing to update when the table is empty
         If DT.Rows.Count = 0 Then Exit Sub
-        'creating an instance of the update form
-        Dim update As New updateForm
+        'show the update form
         updateForm.ShowDialog()
     End Sub
     Private Sub UpdateRecordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateRecordToolStripMenuItem.Click
         'nothing to update when the table is empty
         If DT.Rows.Count = 0 Then Exit Sub
-        'creating an instance of the update recorf form
-        Dim update As New updateForm
+        'show the update record form
         updateForm.ShowDialog()
     End Sub
 
